@@ -58,12 +58,13 @@ Public Class frmOrder
         Using tblOrders As New AppTableAdapters.tblOrdersTableAdapter()
             With dgvOpen
                 ' Only rows with no DatePrinted are listed, soonest due first. Each DueDate must
-                ' convert with CDate or the refresh throws.
-                .DataSource = tblOrders.GetData().
+                ' convert with CDate or the refresh throws. With no open orders the grid gets an
+                ' empty table, since CopyToDataTable throws on an empty list.
+                Dim varOpen = tblOrders.GetData().
                               Where(Function(varRec) varRec.IsDatePrintedNull()).
                               Select(Function(varRec) varRec).
-                              OrderBy(Function(varRec) CDate(varRec.DueDate)).
-                              CopyToDataTable()
+                              OrderBy(Function(varRec) CDate(varRec.DueDate))
+                .DataSource = If(varOpen.Any(), varOpen.CopyToDataTable(), New App.tblOrdersDataTable())
 
                 .ClearSelection()
             End With
@@ -93,8 +94,10 @@ Public Class frmOrder
 
         bndOrders.AddNew()
 
-        ' AddNew must run first, so this text lands in the new row through the binding.
+        ' AddNew must run first, so this text lands in the new row through the binding, which
+        ' writes it at once (Mono does not pull bound text that code set when the edit ends).
         txtOrder.Text = intOrder.ToString()
+        txtOrder.DataBindings("Text").WriteValue()
 
         btnEdit_Click(Me, Nothing)
     End Sub
@@ -214,7 +217,7 @@ Public Class frmOrder
                           txtLine2.Text.Trim() +
                           txtLine3.Text.Trim() +
                           txtLine4.Text.Trim()
-
+        txtMKTCode.DataBindings("Text").WriteValue()
     End Sub
 
     Private Sub dgvOpen_CellContentDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvOpen.CellContentDoubleClick

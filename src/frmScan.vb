@@ -296,10 +296,10 @@ Public Class frmScan
         Try
             Dim intSerial As Integer = clsUtility.ExtractNumerics(Serial)
             Dim intSerial_End = intSerial + Quantity - 1
-            ' Every run of digits in Serial is replaced by the end number, without padding. If
-            ' ExtractNumerics gives 1000 for "AB1000" and Quantity is 50, the result is "AB1049";
-            ' "AB0100" with 5 gives "AB104" if it gives 100.
-            CalcSerial = System.Text.RegularExpressions.Regex.Replace(Serial, "[0-9]{1,}", intSerial_End.ToString)
+            ' Every run of digits in Serial is replaced by the end number, zero-padded to the
+            ' run's length. If ExtractNumerics gives 1000 for "AB1000" and Quantity is 50, the
+            ' result is "AB1049"; "001001" with 5 gives "001005".
+            CalcSerial = System.Text.RegularExpressions.Regex.Replace(Serial, "[0-9]{1,}", Function(m) intSerial_End.ToString.PadLeft(m.Length, "0"c))
         Catch ex As Exception
             CalcSerial = "*ERROR*"
         End Try

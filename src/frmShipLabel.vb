@@ -38,9 +38,8 @@ Public Class frmShipLabel
         btnCreate.Visible = bndShipLabel.Count <> 0 ' Makes the create button visible only if there are records in the list
         If Integer.TryParse(strOrder, lngResult) Then ' Only a valid order number can be removed
             Using tblShipLabel As New AppTableAdapters.tblShipLabelTableAdapter
-                ' The grid is filled before this delete runs. An order above 32767 passes the
-                ' Integer check, but CShort throws here.
-                tblShipLabel.delOrders(CShort(txtOrder.Text.Trim())) ' Removes the order just printed
+                ' The grid is filled before this delete runs.
+                tblShipLabel.delOrders(CInt(txtOrder.Text.Trim())) ' Removes the order just printed
             End Using
         End If
         txtOrder.Clear()

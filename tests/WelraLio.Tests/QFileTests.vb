@@ -63,4 +63,29 @@ Public Class QFileTests
         Directory.Delete(strFolder, True)
     End Sub
 
+    <Fact>
+    Public Sub ImportQFilesAddsNewOrdersOnlyAndDeletesTheFiles()
+        NewDatabase()
+        Query("INSERT INTO tblOrders (Site, [Order], DueDate, Model) VALUES ('0Y', 70001, '12/20/2026', 'OLD')")
+        Dim strFolder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName(), "QFiles")).Parent.FullName
+        WriteQFile(Path.Combine(strFolder, "QFiles", "a.q"), "0Y", "070001", "26/12/20", ModelLine("A", "NEW", "A1", "", "001001", "5"))
+        WriteQFile(Path.Combine(strFolder, "QFiles", "b.q"), "1B", "070002", "26/12/18",
+                   ModelLine("A", "MODEL-ONE", "A1  B2", "12345678901", "AB001200C", "5"), ModelLine("B", "MODEL-TWO", "X9", "", "000100", "250"))
+        Dim strInfo As String = Nothing
+        Environment.CurrentDirectory = strFolder
+        WhenShown(Of frmMain)(Sub(f)
+                                  f.btnImportQFiles.PerformClick()
+                                  strInfo = f.staMain_Info.Text
+                                  f.mnuFile_Exit.PerformClick()
+                              End Sub)
+
+        Call New My.MyApplication().Run(New String() {})
+
+        Assert.Equal("QFile Import Complete", strInfo)
+        Assert.Empty(Directory.GetFiles(Path.Combine(strFolder, "QFiles")))
+        Assert.Equal({"70001 0Y 12/20/2026 OLD", "70002 1B 12/18/2026 MODEL-ONE A1 B2 A1B2 12345678901 AB 001204 C 5", "70002 1B 12/18/2026 MODEL-TWO X9  X9   000349  250"},
+                     Query("SELECT [Order], Site, DueDate, Model, Line1, Line2, MKTCode, UPCCode, SerialPFX, Serial, SerialSFX, Qty FROM tblOrders ORDER BY IDRecord").Rows.Cast(Of DataRow)().
+                         Select(Function(r) String.Join(" ", r.ItemArray).Trim()).ToArray())
+    End Sub
+
 End Class

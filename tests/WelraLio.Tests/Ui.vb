@@ -6,12 +6,19 @@
 ''' </summary>
 Public Module Ui
 
-    ''' <summary>Runs Action on the first open form of type T, once it has loaded.</summary>
-    Public Sub WhenShown(Of T As Form)(Action As Action(Of T))
+    ''' <summary>
+    ''' Runs Action on the first open form of type T once it has loaded: it must be seen on two
+    ''' ticks running, since a form's Load may let a tick through (Application.DoEvents).
+    ''' </summary>
+    Public Sub WhenShown(Of T As Form)(Action As Action(Of T), Optional TypeName As String = Nothing)
         Dim tmrWait As New Timer With {.Interval = 100}
+        Dim frmSeen As T = Nothing
         AddHandler tmrWait.Tick, Sub()
-                                     Dim frmOpen As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                     If frmOpen Is Nothing Then Return
+                                     Dim frmOpen As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso (TypeName Is Nothing OrElse f.GetType().Name = TypeName))
+                                     If frmOpen Is Nothing OrElse frmOpen IsNot frmSeen Then
+                                         frmSeen = frmOpen
+                                         Return
+                                     End If
                                      tmrWait.Dispose()
                                      Action(frmOpen)
                                  End Sub
@@ -23,13 +30,21 @@ Public Module Ui
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {New KeyEventArgs(Key)})
     End Sub
 
-    ''' <summary>The text of the first open message box, which is then closed.</summary>
-    Public Sub WhenMessage(Action As Action(Of String))
+    ''' <summary>Closes a modal window as its close button does.</summary>
+    Public Sub CloseWindow(Target As Form)
+        Target.DialogResult = DialogResult.Cancel
+    End Sub
+
+    ''' <summary>
+    ''' Hands the text of the next message box to Action, then answers it with the button named
+    ''' Answer, or closes it.
+    ''' </summary>
+    Public Sub WhenMessage(Action As Action(Of String), Optional Answer As String = Nothing)
         WhenShown(Of Form)(Sub(f)
-                               If f.GetType().Name <> "MessageBoxForm" Then Return
                                Action(f.Controls.Cast(Of Control)().Select(Function(c) c.Text).Aggregate(f.Text, Function(a, b) a & " " & b))
-                               f.Close()
-                           End Sub)
+                               Dim btnAnswer As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
+                               If btnAnswer Is Nothing Then f.Close() Else btnAnswer.PerformClick()
+                           End Sub, "MessageBoxForm")
     End Sub
 
 End Module
