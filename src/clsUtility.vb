@@ -74,6 +74,10 @@ Public Class clsUtility
                 .UseShellExecute = True
                 .CreateNoWindow = False
                 .FileName = URLAddress
+                ' Mono's shell execute opens no address on Linux: the desktop's opener is handed it.
+                If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Environment.OSVersion.Platform = PlatformID.Unix Then
+                    .Arguments = $"""{ .FileName}""" : .FileName = "xdg-open" : .UseShellExecute = False
+                End If
             End With
 
             objProcess.Start()
@@ -90,6 +94,9 @@ Public Class clsUtility
                 .CreateNoWindow = False
                 ' An omitted body still produces an empty body= parameter.
                 .FileName = $"mailto:{EmailAddress}?subject={Subject}&body={Body}"
+                If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Environment.OSVersion.Platform = PlatformID.Unix Then
+                    .Arguments = $"""{ .FileName}""" : .FileName = "xdg-open" : .UseShellExecute = False
+                End If
             End With
 
             objProcess.Start()
