@@ -28,6 +28,8 @@ Public Class frmOrder
 
             ' Prevents a white text on white background when the row is selected.
             .DefaultCellStyle.ForeColor = Color.Black
+            ' Rows as tall as the cell font needs; Mono keeps them at 22 pixels and then draws no text.
+            .RowTemplate.Height = .DefaultCellStyle.Font.Height + 9
         End With
 
         With dgvOpen
@@ -37,6 +39,7 @@ Public Class frmOrder
             ' Prevents a white text on white background when the row is selected.
             .DefaultCellStyle.ForeColor = Color.Black
             .AutoGenerateColumns = False
+            .RowTemplate.Height = .DefaultCellStyle.Font.Height + 9
         End With
 
         btnReset.PerformClick()
@@ -92,7 +95,8 @@ Public Class frmOrder
         ' Get the next OrderID.
         Dim intOrder As New Integer?(tblOrders.GetOrderID().GetValueOrDefault(70000))
 
-        bndOrders.AddNew()
+        ' Mono leaves the position where it was, so the new row is made the current one here.
+        bndOrders.Position = bndOrders.IndexOf(bndOrders.AddNew())
 
         ' AddNew must run first, so this text lands in the new row through the binding, which
         ' writes it at once (Mono does not pull bound text that code set when the edit ends).
@@ -117,6 +121,8 @@ Public Class frmOrder
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' Validate(False) pushes the focused box's pending text into the binding before EndEdit.
         Me.Validate(False)
+        ' Mono does not implement Validate, so the focused box's text is written here.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then ActiveControl?.DataBindings("Text")?.WriteValue()
 
         Try
             bndOrders.EndEdit()
@@ -225,6 +231,14 @@ Public Class frmOrder
         ' searched.
         txtSearch.Text = dgvOpen(2, e.RowIndex).Value.ToString()
         txtSearch_KeyDown(Me, New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    ' Mono raises no CellContentDoubleClick (nor gives the point within the cell), so a
+    ' double-click on a cell raises it here.
+    Private Sub dgvOpen_CellMouseDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles dgvOpen.CellMouseDoubleClick
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso e.RowIndex >= 0 Then
+            dgvOpen_CellContentDoubleClick(sender, New DataGridViewCellEventArgs(e.ColumnIndex, e.RowIndex))
+        End If
     End Sub
 
     Private Sub dgvOpen_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvOpen.CellContentClick

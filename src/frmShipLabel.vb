@@ -8,6 +8,7 @@ Public Class frmShipLabel
         ' Make sure columns do not automatically generate
         With dgvShip
             .AutoGenerateColumns = False ' We already have a set of columns
+            .RowTemplate.Height = .DefaultCellStyle.Font.Height + 9 ' Rows as tall as the cell font needs; Mono keeps them at 22 pixels and then draws no text
         End With
     End Sub
     ''' <summary>

@@ -20,10 +20,10 @@ Public Class OrderTests
         PressKey(Form.txtSearch, Keys.Enter)
     End Sub
 
-    ' Types into a bound box and leaves it, as a user does.
+    ' Goes into a box and types, as a user does.
     Private Shared Sub Type(Box As TextBox, Text As String)
+        Box.Focus()
         Box.Text = Text
-        Box.DataBindings(0).WriteValue()
     End Sub
 
     <Fact>
@@ -56,15 +56,22 @@ Public Class OrderTests
     End Sub
 
     <Fact>
-    Public Sub AddTakesTheNextOrderNumber()
+    Public Sub AddAfterASearchSavesANewOrderWithTheNextNumber()
         NewDatabase()
         AddOrders()
-        Dim strOrder As String = Nothing
+        Dim strPosition As String = Nothing
         InOrderEditor(Sub(f)
+                          Search(f, "70001")
                           f.btnAdd.PerformClick()
-                          strOrder = f.txtOrder.Text
+                          strPosition = $"{f.bndOrders.Position} {f.bndOrders.Count} {f.txtOrder.Text} {f.txtSite.Text}"
+                          Type(f.txtSite, "1B")
+                          Type(f.txtDueDate, "12/28/2026")
+                          f.btnSave.PerformClick()
                       End Sub)
-        Assert.Equal("70004", strOrder)
+        ' The new row is the current one, the order searched for stays as it was.
+        Assert.Equal("1 2 70004 ", strPosition)
+        Assert.Equal({"70001 0Y M1", "70002 0Y M2", "70003 1B M3", "70004 1B "},
+                     Query("SELECT [Order], Site, Model FROM tblOrders ORDER BY [Order]").Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray)).ToArray())
     End Sub
 
     <Fact>
@@ -77,6 +84,7 @@ Public Class OrderTests
                           intFound = f.dgvOrders.RowCount
                           f.btnEdit.PerformClick()
                           Type(f.txtLine2, "Z2")
+                          f.btnMKTCode.Focus()
                           f.btnMKTCode.PerformClick()
                           f.btnSave.PerformClick()
                       End Sub)
@@ -90,8 +98,8 @@ Public Class OrderTests
         AddOrders()
         Dim strLoaded As String = Nothing, strMessage As String = Nothing
         InOrderEditor(Sub(f)
-                          GetType(DataGridView).GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                              Invoke(f.dgvOpen, {New DataGridViewCellEventArgs(2, 0)})
+                          GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                              Invoke(f.dgvOpen, {New DataGridViewCellMouseEventArgs(2, 0, 10, 10, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
                           strLoaded = f.txtOrder.Text
                           WhenMessage(Sub(m) strMessage = m, "Yes")
                           f.btnDelete.PerformClick()
