@@ -58,6 +58,9 @@ Public Class frmScan
             .Start()
         End With
 
+        ' Mono's layout grows the print group over the result group, so the result stays in front.
+        grpResult.BringToFront()
+
         ClearForm()
 
     End Sub
