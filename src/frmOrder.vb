@@ -223,7 +223,7 @@ Public Class frmOrder
                           txtLine2.Text.Trim() +
                           txtLine3.Text.Trim() +
                           txtLine4.Text.Trim()
-        txtMKTCode.DataBindings("Text").WriteValue()
+        txtMKTCode.DataBindings("Text").WriteValue() ' Written at once, as the order number in Add.
     End Sub
 
     Private Sub dgvOpen_CellContentDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvOpen.CellContentDoubleClick
