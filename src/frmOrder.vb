@@ -184,6 +184,9 @@ Public Class frmOrder
 
         dgvOpen.Enabled = True
         txtSearch.Focus()
+        ' Mono writes a box into its row whenever it loses the focus and ends that edit at once
+        ' but on the first row, so what it wrote since the rows were read or saved is dropped here.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then rstApp.tblOrders.RejectChanges() : bndOrders.ResetBindings(False)
 
         RefreshOrders()
     End Sub

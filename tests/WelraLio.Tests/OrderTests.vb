@@ -75,6 +75,47 @@ Public Class OrderTests
     End Sub
 
     <Fact>
+    Public Sub TwoAddsInOneVisitAreBothSaved()
+        NewDatabase()
+        Dim strError As String = Nothing
+        InOrderEditor(Sub(f)
+                          Dim tmrError As Timer = WhenMessage(Sub(m) strError = m)
+                          For Each strModel As String In {"M8", "M9"}
+                              f.btnAdd.PerformClick()
+                              Type(f.txtSite, "0Y")
+                              Type(f.txtDueDate, "12/24/2026")
+                              Type(f.txtModel, strModel)
+                              f.btnSave.PerformClick()
+                          Next
+                          tmrError.Dispose()
+                      End Sub)
+        Assert.Null(strError)
+        Assert.Equal({"70000 M8", "70001 M9"},
+                     Query("SELECT [Order], Model FROM tblOrders ORDER BY [Order]").Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray)).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ResetDropsAnEditOfTheSecondLineOfASearch()
+        NewDatabase()
+        AddOrders()
+        Query("INSERT INTO tblOrders (Site, [Order], DueDate, Model, Serial, Qty) VALUES ('0Y', 70001, '12/20/2026', 'M4', '002005', 7)")
+        Dim strQty As String = Nothing
+        InOrderEditor(Sub(f)
+                          Search(f, "70001")
+                          f.dgvOrders.CurrentCell = f.dgvOrders(0, 1)
+                          f.btnEdit.PerformClick()
+                          Type(f.txtQty, "999")
+                          f.txtUInit.Focus() ' Tab to the next box.
+                          f.btnReset.PerformClick()
+                          strQty = f.txtQty.Text
+                          f.btnEdit.PerformClick()
+                          f.btnSave.PerformClick()
+                      End Sub)
+        Assert.Equal("7", strQty)
+        Assert.Equal({"5", "7"}, Query("SELECT Qty FROM tblOrders WHERE [Order] = 70001 ORDER BY Qty").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub SearchThenEditAndSaveUpdatesTheOrder()
         NewDatabase()
         AddOrders()

@@ -9,8 +9,9 @@ Public Module Ui
     ''' <summary>
     ''' Runs Action on the first open form of type T once it has loaded: it must be seen on two
     ''' ticks running, since a form's Load may let a tick through (Application.DoEvents).
+    ''' Returns the waiting timer, which a test that expects no such window disposes.
     ''' </summary>
-    Public Sub WhenShown(Of T As Form)(Action As Action(Of T), Optional TypeName As String = Nothing)
+    Public Function WhenShown(Of T As Form)(Action As Action(Of T), Optional TypeName As String = Nothing) As Timer
         Dim tmrWait As New Timer With {.Interval = 100}
         Dim frmSeen As T = Nothing
         AddHandler tmrWait.Tick, Sub()
@@ -23,7 +24,8 @@ Public Module Ui
                                      Action(frmOpen)
                                  End Sub
         tmrWait.Start()
-    End Sub
+        Return tmrWait
+    End Function
 
     ''' <summary>Raises a key press on a control as the keyboard would.</summary>
     Public Sub PressKey(Target As Control, Key As Keys)
@@ -39,12 +41,12 @@ Public Module Ui
     ''' Hands the text of the next message box to Action, then answers it with the button named
     ''' Answer, or closes it.
     ''' </summary>
-    Public Sub WhenMessage(Action As Action(Of String), Optional Answer As String = Nothing)
-        WhenShown(Of Form)(Sub(f)
+    Public Function WhenMessage(Action As Action(Of String), Optional Answer As String = Nothing) As Timer
+        Return WhenShown(Of Form)(Sub(f)
                                Action(f.Controls.Cast(Of Control)().Select(Function(c) c.Text).Aggregate(f.Text, Function(a, b) a & " " & b))
                                Dim btnAnswer As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
                                If btnAnswer Is Nothing Then f.Close() Else btnAnswer.PerformClick()
                            End Sub, "MessageBoxForm")
-    End Sub
+    End Function
 
 End Module
