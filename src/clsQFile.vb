@@ -79,8 +79,8 @@ Public Class clsQFile
             m_lstQFiles = Directory.EnumerateFiles(QFilePath, "*.q", SearchOption.TopDirectoryOnly).ToList
             If m_lstQFiles.Count <> 0 Then LoadQFiles(m_lstQFiles)
         Catch ex As Exception
-            ' Any failure is shown and swallowed. GEOrder keeps the orders added before it, and
-            ' the file being read when it happened is not deleted.
+            ' Any failure is shown and swallowed. GEOrder keeps the orders of the files read before
+            ' it; the file being read when it happened adds none and is not deleted.
             MessageBox.Show(ex.Message, "QFile Import Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
 
@@ -91,6 +91,8 @@ Public Class clsQFile
 
         'For each Q file retrieved
         For Each strFile As String In QFiles
+            ' A file's orders join GEOrder only once the whole file has been read.
+            Dim lstFileOrders As New List(Of Order)
             ' The reader must be closed before File.Delete below can remove the file.
             Using strmReader As New StreamReader(strFile)
                 'Read Q File header info
@@ -126,9 +128,10 @@ Public Class clsQFile
                             .Department = strModel.Substring(enuModel.Department, 2).Trim
                             .Model = strModel.Substring(enuModel.Model, 13).Trim
                             ' Padding to 16 keeps the four 4-character slices below in range when
-                            ' the code is short or blank. For example, "A1  B2" gives Line1 "A1",
+                            ' the code is short or blank, and only trailing blanks are trimmed, so
+                            ' each slot keeps its place. For example, "A1  B2" gives Line1 "A1",
                             ' Line2 "B2", empty Line3 and Line4, then MKTCode "A1B2".
-                            .MKTCode = strModel.Substring(enuModel.MKTCode, 16).Trim.PadRight(16)
+                            .MKTCode = strModel.Substring(enuModel.MKTCode, 16).TrimEnd.PadRight(16)
                             .Line1 = .MKTCode.Substring(0, 4).Trim
                             .Line2 = .MKTCode.Substring(4, 4).Trim
                             .Line3 = .MKTCode.Substring(8, 4).Trim
@@ -146,10 +149,11 @@ Public Class clsQFile
                         End With
 
                         'Add the new order to the list.
-                        GEOrder.Add(objOrder)
+                        lstFileOrders.Add(objOrder)
                     End If
                 End While
             End Using
+            GEOrder.AddRange(lstFileOrders)
 
             'Delete the file once processing is complete.
             File.Delete(strFile)

@@ -92,8 +92,9 @@ Public Class clsUtility
             With objProcess.StartInfo
                 .UseShellExecute = True
                 .CreateNoWindow = False
-                ' An omitted body still produces an empty body= parameter.
-                .FileName = $"mailto:{EmailAddress}?subject={Subject}&body={Body}"
+                ' An omitted body still produces an empty body= parameter. Subject and body are
+                ' escaped, so an ampersand, hash, question mark or line break stays in its text.
+                .FileName = $"mailto:{EmailAddress}?subject={Uri.EscapeDataString(Subject)}&body={Uri.EscapeDataString(If(Body, String.Empty))}"
                 If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Environment.OSVersion.Platform = PlatformID.Unix Then
                     .Arguments = $"""{ .FileName}""" : .FileName = "xdg-open" : .UseShellExecute = False
                 End If

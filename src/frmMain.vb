@@ -67,35 +67,41 @@ Public Class frmMain
         ' disable the interface
         Me.Enabled = False
         Me.staMain_Info.Text = String.Empty
-        ' using QFile importer, using defaults table adapter, using table instance
-        Using QFiles As New clsQFile(String.Format("{0}\QFiles\", Environment.CurrentDirectory))
-            Using daDefaults As New AppTableAdapters.tblOrdersTableAdapter()
-                Using tblDefaults As New App.tblOrdersDataTable()
-                    ' load table
-                    daDefaults.Fill(tblDefaults)
-                    ' loop through parsed QFiles
-                    For Each rQFile As clsQFile.Order In QFiles.GEOrder
-                        ' get default by OrderID (no duplicates)
-                        Dim rDefault As DataRow = tblDefaults.Select(String.Format("{0}={1}", tblDefaults.OrderColumn.ColumnName, rQFile.OrderID)).FirstOrDefault()
-                        ' if qfile order not in table
-                        If rDefault Is Nothing Then
-                            ' update information
-                            Me.staMain_Info.Text = String.Format("Processing Order: {0}", rQFile.OrderID)
-                            Application.DoEvents()
-                            ' insert qfile record
-                            With rQFile
-                                daDefaults.Insert(.Site, .OrderID, .DueDate.ToShortDateString, .Department, .Model,
-                                                  .Line1, .Line2, .Line3, .Line4, .MKTCode, .UPCode, .SerialPFX, String.Empty,
-                                                  String.Empty, .Serial, .SerialSFX, .Qty, String.Empty, Nothing, String.Empty,
-                                                  String.Empty, String.Empty, String.Empty)
-                            End With
-                        End If
-                    Next
+        Try
+            ' using QFile importer, using defaults table adapter, using table instance
+            Using QFiles As New clsQFile(String.Format("{0}\QFiles\", Environment.CurrentDirectory))
+                Using daDefaults As New AppTableAdapters.tblOrdersTableAdapter()
+                    Using tblDefaults As New App.tblOrdersDataTable()
+                        ' load table
+                        daDefaults.Fill(tblDefaults)
+                        ' loop through parsed QFiles
+                        For Each rQFile As clsQFile.Order In QFiles.GEOrder
+                            ' get default by OrderID (no duplicates)
+                            Dim rDefault As DataRow = tblDefaults.Select(String.Format("{0}={1}", tblDefaults.OrderColumn.ColumnName, rQFile.OrderID)).FirstOrDefault()
+                            ' if qfile order not in table
+                            If rDefault Is Nothing Then
+                                ' update information
+                                Me.staMain_Info.Text = String.Format("Processing Order: {0}", rQFile.OrderID)
+                                Application.DoEvents()
+                                ' insert qfile record
+                                With rQFile
+                                    daDefaults.Insert(.Site, .OrderID, .DueDate.ToShortDateString, .Department, .Model,
+                                                      .Line1, .Line2, .Line3, .Line4, .MKTCode, .UPCode, .SerialPFX, String.Empty,
+                                                      String.Empty, .Serial, .SerialSFX, .Qty, String.Empty, Nothing, String.Empty,
+                                                      String.Empty, String.Empty, String.Empty)
+                                End With
+                            End If
+                        Next
+                    End Using
                 End Using
             End Using
-        End Using
-        ' update the info and re-enable the form
-        Me.staMain_Info.Text = "QFile Import Complete"
+            ' update the info
+            Me.staMain_Info.Text = "QFile Import Complete"
+        Catch ex As Exception
+            ' a failed read or insert is shown, and the form comes back
+            MessageBox.Show(ex.Message, "QFile Import Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
+        ' re-enable the form
         Me.Enabled = True
     End Sub
 

@@ -54,6 +54,8 @@ Public Class frmMsgBox
                     .Left = btnFalse.Left
                     .DialogResult = Windows.Forms.DialogResult.OK
                 End With
+                ' Cancel, under OK, leaves the focus and Enter to OK.
+                btnFalse.Visible = False
             Case MsgReply.OkCancel
                 Me.btnTrue.DialogResult = Windows.Forms.DialogResult.OK
                 Me.btnFalse.DialogResult = Windows.Forms.DialogResult.Cancel

@@ -14,6 +14,7 @@ Public Class frmOrder
         AddHandler tmrTimer.Tick, Sub()
                                       staMain_Date.Text = String.Format("{0:yyyy.MM.dd HH:mm}", DateTime.Now)
                                   End Sub
+        AddHandler Disposed, Sub() tmrTimer.Dispose() ' The clock stops with the form.
         With tmrTimer
             ' A 15-second tick keeps the minute-level clock at most 15 seconds behind.
             .Interval = 15000
@@ -231,7 +232,8 @@ Public Class frmOrder
 
     Private Sub dgvOpen_CellContentDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvOpen.CellContentDoubleClick
         ' Column index 2 is the Order column. Reordering the dgvOpen columns changes what gets
-        ' searched.
+        ' searched. A double-click on a column header (row -1) loads nothing.
+        If e.RowIndex < 0 Then Return
         txtSearch.Text = dgvOpen(2, e.RowIndex).Value.ToString()
         txtSearch_KeyDown(Me, New KeyEventArgs(Keys.Enter))
     End Sub

@@ -51,6 +51,7 @@ Public Class frmScan
 
         Dim tmr As New Timer()
         AddHandler tmr.Tick, Sub() staMain_Date.Text = String.Format("{0:yyyy.MM.dd HH:mm}", Date.Now)
+        AddHandler Disposed, Sub() tmr.Dispose() ' The clock stops with the form.
         With tmr
             ' The clock shows minutes only, so a 15-second tick keeps it at most 15 seconds
             ' behind.
@@ -288,9 +289,14 @@ Public Class frmScan
     Private Sub SaveScan()
         Using da As New AppTableAdapters.tblScanTableAdapter
             ' CInt, CByte and CShort throw on text that is not a number or is out of range, such
-            ' as a box above 255. An empty reprint quantity, as in print mode, is stored as 0.
-            da.Insert(txtSite.Text, CInt(txtOrder.Text), CByte(txtBox.Text), txtModel.Text, txtBSSerial.Text, txtESSSerial.Text, CShort(txtSQty.Text), Date.Now, staMain_User.Text,
+            ' as a box above 255; such a run is not saved and fails, as an *ERROR* does. An empty
+            ' reprint quantity, as in print mode, is stored as 0.
+            Try
+                da.Insert(txtSite.Text, CInt(txtOrder.Text), CByte(txtBox.Text), txtModel.Text, txtBSSerial.Text, txtESSSerial.Text, CShort(txtSQty.Text), Date.Now, staMain_User.Text,
                           txtBPSerial.Text, txtEPSerial.Text, CShort(txtPQty.Text), txtBRSerial.Text, txtERSerial.Text, If(String.IsNullOrEmpty(txtRQty.Text.Trim) = True, 0, CShort(txtRQty.Text)))
+            Catch
+                Call Passed(False)
+            End Try
         End Using
     End Sub
 
@@ -337,9 +343,9 @@ Public Class frmScan
         VerifyPrint = (BSSerial = BPSerial And ESSerial = EPSerial)
     End Function
     Private Function VerifyReprint(BSSerial As String, ESSerial As String, BPSerial As String, EPSerial As String, BRSerial As String, ERSerial As String) As Boolean
-        ' Serials are compared as text, so the range checks order correctly only when serials
-        ' share length and prefix; "AB999" sorts after "AB1000".
-        VerifyReprint = (BSSerial = BPSerial And ESSerial = EPSerial And BPSerial <= BRSerial And EPSerial >= ERSerial And BRSerial <= ERSerial)
+        ' The range checks compare the serials' digits as numbers, so "AB999" comes before "AB1000".
+        Dim SerialNumber = Function(Serial As String) Val(clsUtility.ExtractNumerics(Serial))
+        VerifyReprint = (BSSerial = BPSerial And ESSerial = EPSerial And SerialNumber(BPSerial) <= SerialNumber(BRSerial) And SerialNumber(EPSerial) >= SerialNumber(ERSerial) And SerialNumber(BRSerial) <= SerialNumber(ERSerial))
     End Function
 
 

@@ -108,8 +108,9 @@ Public Class frmShipLabel
         Dim intBXQty As Integer = CInt(gvrRow.DataGridView(dgvShip_BXQty1.Index, gvrRow.Index).Value)
         ' The fill size is the box quantity plus the site's overflow, rounded up. For example,
         ' BXQty 100 at a 5% site gives ceiling(105.0) = 105; at site 0Y it gives 101. A BXQty of
-        ' zero gives a fill of zero, and the box count below then overflows CInt and throws.
+        ' zero gives a fill of zero, which no box count can hold, so the row is refused.
         Dim intFillQty As Integer = CInt(Math.Ceiling(intBXQty * (1 + dblPercent))) ' This is the room for slack
+        If intFillQty = 0 Then Throw New InvalidOperationException($"Model {CStr(gvrRow.DataGridView(dgvShip_Model.Index, gvrRow.Index).Value)} has a box quantity of 0")
         Dim totalBoxes As Integer = CInt(Math.Ceiling(lngQty / intFillQty))
         ' For example, Qty 230 with a fill of 105 gives 3 boxes of 105, 105 and 20. A Qty of zero
         ' gives zero boxes, and the loop below never runs.
@@ -186,20 +187,25 @@ Public Class frmShipLabel
         ' change partway through.
         btnCreate.Enabled = False
         dgvShip.Enabled = False
-        ' Clearing the list stops labels from an earlier click from being inserted again.
-        m_lstShipLabel.Clear()
-        For Each DataGridRow As DataGridViewRow In dgvShip.SelectedRows() ' Loop through all the rows
-            CalcBox(DataGridRow) ' Calculates the serials and then the boxes needed
-        Next
-        Using tblShipLabel As New AppTableAdapters.tblShipLabelTableAdapter
-            For Each ShipLabel As dbShipLabel In m_lstShipLabel ' Loop through the list of lables
-                With ShipLabel ' Add it to the database
-                    tblShipLabel.Insert(.shp_Order, .shp_Site, .shp_Date, .shp_Dept, .shp_Bldg, .shp_Model, .shp_SerialPFX,
-                            .shp_BegSerial, .shp_EndSerial, .shp_SerialSFX, .shp_IDGroup, .shp_Form, .shp_BoxType, .shp_Qty, .shp_Box, .shp_BoxQty, .shp_Boxes, .shp_LabelSerial)
-                End With
+        Try
+            ' Clearing the list stops labels from an earlier click from being inserted again.
+            m_lstShipLabel.Clear()
+            For Each DataGridRow As DataGridViewRow In dgvShip.SelectedRows() ' Loop through all the rows
+                CalcBox(DataGridRow) ' Calculates the serials and then the boxes needed
             Next
-        End Using
-        frmMsgBox.Show("Order", "Order(s) added to shipping label table", frmMsgBox.MsgIcon.Information, frmMsgBox.MsgReply.Ok)
+            Using tblShipLabel As New AppTableAdapters.tblShipLabelTableAdapter
+                For Each ShipLabel As dbShipLabel In m_lstShipLabel ' Loop through the list of lables
+                    With ShipLabel ' Add it to the database
+                        tblShipLabel.Insert(.shp_Order, .shp_Site, .shp_Date, .shp_Dept, .shp_Bldg, .shp_Model, .shp_SerialPFX,
+                            .shp_BegSerial, .shp_EndSerial, .shp_SerialSFX, .shp_IDGroup, .shp_Form, .shp_BoxType, .shp_Qty, .shp_Box, .shp_BoxQty, .shp_Boxes, .shp_LabelSerial)
+                    End With
+                Next
+            End Using
+            frmMsgBox.Show("Order", "Order(s) added to shipping label table", frmMsgBox.MsgIcon.Information, frmMsgBox.MsgReply.Ok)
+        Catch objEx As Exception
+            ' A row that can't be boxed or saved stops the run, which is said; the form stays usable.
+            frmMsgBox.Show("Order", objEx.Message, frmMsgBox.MsgIcon.Warning, frmMsgBox.MsgReply.Ok)
+        End Try
         With dgvShip
             .Enabled = True
             .ClearSelection()

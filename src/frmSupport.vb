@@ -47,7 +47,7 @@ Public Class frmSupport
     ''' Every link that is shown must have a Tag first, because the click handler calls
     ''' Tag.ToString.
     ''' </summary>
-    Private Sub ProcessLink(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkLink1.LinkClicked, lnkLink2.LinkClicked, lnkLink3.LinkClicked, lnkLink4.LinkClicked, lnkLink4.LinkClicked, lnkLink5.LinkClicked, lnkLink6.LinkClicked
+    Private Sub ProcessLink(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkLink1.LinkClicked, lnkLink2.LinkClicked, lnkLink3.LinkClicked, lnkLink4.LinkClicked, lnkLink5.LinkClicked, lnkLink6.LinkClicked
         With DirectCast(sender, LinkLabel)
             clsUtility.ProcessLink(.Tag.ToString)
             .LinkVisited = True

@@ -28,11 +28,12 @@ Public Class QFileTests
         Dim strFile As String = Path.Combine(strFolder, "order.q")
         WriteQFile(strFile, "0Y", "070123", "26/12/31",
                    ModelLine("A", "MODEL-ONE", "A1  B2  C3  D4", "123456789012", "AB001200C", "5"),
-                   ModelLine("B", "MODEL-TWO", "X9", "", "000100", "250"))
+                   ModelLine("B", "MODEL-TWO", "X9", "", "000100", "250"),
+                   ModelLine("C", "MODEL-THREE", "    B2  C3", "", "000100", "1"))
 
         Using QFiles As New clsQFile(strFolder)
             Assert.False(File.Exists(strFile))
-            Assert.Equal(2, QFiles.GEOrder.Count)
+            Assert.Equal(3, QFiles.GEOrder.Count)
             With QFiles.GEOrder(0)
                 Assert.Equal({"0Y", "70123", "2026-12-31", "A", "MODEL-ONE"}, {.Site, .OrderID.ToString(), .DueDate.ToString("yyyy-MM-dd"), .Department, .Model})
                 Assert.Equal({"A1", "B2", "C3", "D4", "A1B2C3D4", "123456789012"}, {.Line1, .Line2, .Line3, .Line4, .MKTCode, .UPCode})
@@ -42,6 +43,8 @@ Public Class QFileTests
                 Assert.Equal({"X9", "", "", "", "X9", ""}, {.Line1, .Line2, .Line3, .Line4, .MKTCode, .UPCode})
                 Assert.Equal({"", "000349", "", "250"}, {.SerialPFX, .Serial, .SerialSFX, .Qty.ToString()})
             End With
+            ' A blank first slot keeps the later slots in their places.
+            Assert.Equal({"", "B2", "C3", "", "B2C3"}, {QFiles.GEOrder(2).Line1, QFiles.GEOrder(2).Line2, QFiles.GEOrder(2).Line3, QFiles.GEOrder(2).Line4, QFiles.GEOrder(2).MKTCode})
         End Using
         Directory.Delete(strFolder, True)
     End Sub

@@ -34,9 +34,11 @@ Public Class ScanTests
     End Sub
 
     <Fact>
-    Public Sub WrongLastSerialFailsAndSavesNothing()
+    Public Sub WrongLastSerialOrUnsavableLabelFailsAndSavesNothing()
         NewDatabase()
         Assert.Equal("FAILED", RunScans("*SCAN*", "jdoe", "0Y*3*70001*MODEL-ONE*5*001001", FormSerial("001001"), FormSerial("001004")))
+        ' Box 300 does not fit tblScan's box column.
+        Assert.Equal("FAILED", RunScans("*SCAN*", "jdoe", "0Y*300*70001*MODEL-ONE*5*001001", FormSerial("001001"), FormSerial("001005")))
         Assert.Equal(0, Query("SELECT * FROM tblScan").Rows.Count)
     End Sub
 
@@ -47,6 +49,9 @@ Public Class ScanTests
                                         FormSerial("AB1002"), FormSerial("AB1004"), FormSerial("AB1009")))
         Dim tblScan As DataTable = Query("SELECT sca_ESSerial, sch_BRSerial, sch_ERSerial, sch_PQty, sch_RQty FROM tblScan")
         Assert.Equal({"AB1009", "AB1002", "AB1004", "10", "3"}, tblScan.Rows(0).ItemArray.Select(Function(v) CStr(v)).ToArray())
+        ' Serial ranges are compared as numbers, across a power of ten too.
+        Assert.Equal("PASSED", RunScans("*REPRINT*", "jdoe", "1B*1*70002*MODEL-TWO*20*AB990", FormSerial("AB990"),
+                                        FormSerial("AB995"), FormSerial("AB1002"), FormSerial("AB1009")))
     End Sub
 
     <Fact>

@@ -59,6 +59,15 @@ Public Class ShipLabelTests
     End Sub
 
     <Fact>
+    Public Sub ModelWithABoxQuantityOfZeroIsRefused()
+        NewDatabase()
+        AddOrders()
+        Query("UPDATE tblModels SET BXQty1 = 0 WHERE Model = 'M1'")
+        Assert.Equal("Model M1 has a box quantity of 0", CreateLabels("70002", 0))
+        Assert.Equal(0, Query("SELECT * FROM tblShipLabel WHERE shp_Order = 70002").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub CreateWithNothingSelectedSaysSo()
         NewDatabase()
         AddOrders()

@@ -32,7 +32,7 @@ Public Class SupportTests
 
     <Fact>
     Public Sub SupportAddressOpensAMailWithTitleAndVersion()
-        Assert.Equal($"mailto:jexample@labels.example?subject=WelraLio {clsUtility.AppVersion()}&body=", ClickLink(Function(f) f.lnkSecondary_Email))
+        Assert.Equal($"mailto:jexample@labels.example?subject=WelraLio%20{clsUtility.AppVersion().Replace(" ", "%20").Replace(":", "%3A")}&body=", ClickLink(Function(f) f.lnkSecondary_Email))
     End Sub
 
 End Class
