@@ -43,8 +43,10 @@ Public Class QFileTests
                 Assert.Equal({"X9", "", "", "", "X9", ""}, {.Line1, .Line2, .Line3, .Line4, .MKTCode, .UPCode})
                 Assert.Equal({"", "000349", "", "250"}, {.SerialPFX, .Serial, .SerialSFX, .Qty.ToString()})
             End With
-            ' A blank first slot keeps the later slots in their places.
-            Assert.Equal({"", "B2", "C3", "", "B2C3"}, {QFiles.GEOrder(2).Line1, QFiles.GEOrder(2).Line2, QFiles.GEOrder(2).Line3, QFiles.GEOrder(2).Line4, QFiles.GEOrder(2).MKTCode})
+            With QFiles.GEOrder(2)
+                ' A blank first slot keeps the later slots in their places.
+                Assert.Equal({"", "B2", "C3", "", "B2C3"}, {.Line1, .Line2, .Line3, .Line4, .MKTCode})
+            End With
         End Using
         Directory.Delete(strFolder, True)
     End Sub
