@@ -100,7 +100,7 @@ Partial Class frmOrder
         Me.txtSerialBWPFX = New TextBox()
         Me.txtQty = New TextBox()
         Me.txtPrinter = New TextBox()
-        Me.txtESeriaBW = New TextBox()
+        Me.txtESerialBW = New TextBox()
         Me.lblModel = New Label()
         Me.txtModel = New TextBox()
         Me.lblLine1 = New Label()
@@ -133,7 +133,7 @@ Partial Class frmOrder
         Me.dgvOpen_Order = New DataGridViewTextBoxColumn()
         Me.dgvOpen_DueDate = New DataGridViewTextBoxColumn()
         Me.dgvOpen_Dept = New DataGridViewTextBoxColumn()
-        Me.dgvOpen_Models = New DataGridViewTextBoxColumn()
+        Me.dgvOpen_Model = New DataGridViewTextBoxColumn()
         Me.dgvOpen_Line1 = New DataGridViewTextBoxColumn()
         Me.dgvOpen_Line2 = New DataGridViewTextBoxColumn()
         Me.dgvOpen_Line3 = New DataGridViewTextBoxColumn()
@@ -146,7 +146,7 @@ Partial Class frmOrder
         Me.dgvOpen_Serial = New DataGridViewTextBoxColumn()
         Me.dgvOpen_SerialSFX = New DataGridViewTextBoxColumn()
         Me.dgvOpen_Qty = New DataGridViewTextBoxColumn()
-        Me.dgvOpen_Unit = New DataGridViewTextBoxColumn()
+        Me.dgvOpen_UInit = New DataGridViewTextBoxColumn()
         Me.dgvOpen_DatePrinted = New DataGridViewTextBoxColumn()
         Me.dgvOpen_Notes = New DataGridViewTextBoxColumn()
         Me.dgvOpen_LPInit = New DataGridViewTextBoxColumn()
@@ -1003,19 +1003,19 @@ Partial Class frmOrder
         Me.txtPrinter.Size = New Size(150, 26)
         Me.txtPrinter.TabIndex = 48
         '
-        'txtESeriaBW
+        'txtESerialBW
         '
-        Me.txtESeriaBW.Anchor = AnchorStyles.Left
-        Me.txtESeriaBW.BackColor = Color.DarkGray
-        Me.txtESeriaBW.BorderStyle = BorderStyle.FixedSingle
-        Me.txtESeriaBW.CharacterCasing = CharacterCasing.Upper
-        Me.txtESeriaBW.DataBindings.Add(New Binding("Text", Me.bndOrders, "SerialBW", True))
-        Me.txtESeriaBW.ForeColor = Color.Black
-        Me.txtESeriaBW.Location = New Point(135, 451)
-        Me.txtESeriaBW.MaxLength = 9
-        Me.txtESeriaBW.Name = "txtESeriaBW"
-        Me.txtESeriaBW.Size = New Size(150, 26)
-        Me.txtESeriaBW.TabIndex = 30
+        Me.txtESerialBW.Anchor = AnchorStyles.Left
+        Me.txtESerialBW.BackColor = Color.DarkGray
+        Me.txtESerialBW.BorderStyle = BorderStyle.FixedSingle
+        Me.txtESerialBW.CharacterCasing = CharacterCasing.Upper
+        Me.txtESerialBW.DataBindings.Add(New Binding("Text", Me.bndOrders, "SerialBW", True))
+        Me.txtESerialBW.ForeColor = Color.Black
+        Me.txtESerialBW.Location = New Point(135, 451)
+        Me.txtESerialBW.MaxLength = 9
+        Me.txtESerialBW.Name = "txtESerialBW"
+        Me.txtESerialBW.Size = New Size(150, 26)
+        Me.txtESerialBW.TabIndex = 30
         '
         'lblModel
         '
@@ -1312,7 +1312,7 @@ Partial Class frmOrder
         Me.tlpOrders.Controls.Add(Me.lblSerialBWPFX, 0, 13)
         Me.tlpOrders.Controls.Add(Me.txtSerialBWPFX, 1, 13)
         Me.tlpOrders.Controls.Add(Me.lblESerialBW, 0, 14)
-        Me.tlpOrders.Controls.Add(Me.txtESeriaBW, 1, 14)
+        Me.tlpOrders.Controls.Add(Me.txtESerialBW, 1, 14)
         Me.tlpOrders.Controls.Add(Me.lblESerial, 0, 15)
         Me.tlpOrders.Controls.Add(Me.txtESerial, 1, 15)
         Me.tlpOrders.Controls.Add(Me.lblSerialSFX, 0, 16)
@@ -1436,7 +1436,7 @@ Partial Class frmOrder
         Me.dgvOpen.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle5
         Me.dgvOpen.ColumnHeadersHeight = 30
         Me.dgvOpen.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.dgvOpen.Columns.AddRange(New DataGridViewColumn() {Me.dgvOpen_IDRecord, Me.dgvOpen_Site, Me.dgvOpen_Order, Me.dgvOpen_DueDate, Me.dgvOpen_Dept, Me.dgvOpen_Models, Me.dgvOpen_Line1, Me.dgvOpen_Line2, Me.dgvOpen_Line3, Me.dgvOpen_Line4, Me.dgvOpen_MKTCode, Me.dgvOpen_UPCode, Me.dgvOpen_SerialPFX, Me.dgvOpen_SerialBWPFX, Me.dgvOpen_SerialBW, Me.dgvOpen_Serial, Me.dgvOpen_SerialSFX, Me.dgvOpen_Qty, Me.dgvOpen_Unit, Me.dgvOpen_DatePrinted, Me.dgvOpen_Notes, Me.dgvOpen_LPInit, Me.dgvOpen_LAInit, Me.dgvOpen_PrinterNo})
+        Me.dgvOpen.Columns.AddRange(New DataGridViewColumn() {Me.dgvOpen_IDRecord, Me.dgvOpen_Site, Me.dgvOpen_Order, Me.dgvOpen_DueDate, Me.dgvOpen_Dept, Me.dgvOpen_Model, Me.dgvOpen_Line1, Me.dgvOpen_Line2, Me.dgvOpen_Line3, Me.dgvOpen_Line4, Me.dgvOpen_MKTCode, Me.dgvOpen_UPCode, Me.dgvOpen_SerialPFX, Me.dgvOpen_SerialBWPFX, Me.dgvOpen_SerialBW, Me.dgvOpen_Serial, Me.dgvOpen_SerialSFX, Me.dgvOpen_Qty, Me.dgvOpen_UInit, Me.dgvOpen_DatePrinted, Me.dgvOpen_Notes, Me.dgvOpen_LPInit, Me.dgvOpen_LAInit, Me.dgvOpen_PrinterNo})
         DataGridViewCellStyle6.Alignment = DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle6.BackColor = Color.DarkGray
         DataGridViewCellStyle6.Font = New Font("Consolas", 12.0!)
@@ -1511,15 +1511,15 @@ Partial Class frmOrder
         Me.dgvOpen_Dept.SortMode = DataGridViewColumnSortMode.NotSortable
         Me.dgvOpen_Dept.Width = 49
         '
-        'dgvOpen_Models
+        'dgvOpen_Model
         '
-        Me.dgvOpen_Models.DataPropertyName = "Model"
-        Me.dgvOpen_Models.HeaderText = "MODEL"
-        Me.dgvOpen_Models.Name = "dgvOpen_Models"
-        Me.dgvOpen_Models.ReadOnly = True
-        Me.dgvOpen_Models.Resizable = DataGridViewTriState.[False]
-        Me.dgvOpen_Models.SortMode = DataGridViewColumnSortMode.Programmatic
-        Me.dgvOpen_Models.Width = 77
+        Me.dgvOpen_Model.DataPropertyName = "Model"
+        Me.dgvOpen_Model.HeaderText = "MODEL"
+        Me.dgvOpen_Model.Name = "dgvOpen_Model"
+        Me.dgvOpen_Model.ReadOnly = True
+        Me.dgvOpen_Model.Resizable = DataGridViewTriState.[False]
+        Me.dgvOpen_Model.SortMode = DataGridViewColumnSortMode.Programmatic
+        Me.dgvOpen_Model.Width = 77
         '
         'dgvOpen_Line1
         '
@@ -1652,16 +1652,16 @@ Partial Class frmOrder
         Me.dgvOpen_Qty.Resizable = DataGridViewTriState.[False]
         Me.dgvOpen_Qty.SortMode = DataGridViewColumnSortMode.NotSortable
         '
-        'dgvOpen_Unit
+        'dgvOpen_UInit
         '
-        Me.dgvOpen_Unit.DataPropertyName = "UInit"
-        Me.dgvOpen_Unit.HeaderText = "UNIT"
-        Me.dgvOpen_Unit.Name = "dgvOpen_Unit"
-        Me.dgvOpen_Unit.ReadOnly = True
-        Me.dgvOpen_Unit.Resizable = DataGridViewTriState.[False]
-        Me.dgvOpen_Unit.SortMode = DataGridViewColumnSortMode.NotSortable
-        Me.dgvOpen_Unit.Visible = False
-        Me.dgvOpen_Unit.Width = 51
+        Me.dgvOpen_UInit.DataPropertyName = "UInit"
+        Me.dgvOpen_UInit.HeaderText = "UNIT"
+        Me.dgvOpen_UInit.Name = "dgvOpen_UInit"
+        Me.dgvOpen_UInit.ReadOnly = True
+        Me.dgvOpen_UInit.Resizable = DataGridViewTriState.[False]
+        Me.dgvOpen_UInit.SortMode = DataGridViewColumnSortMode.NotSortable
+        Me.dgvOpen_UInit.Visible = False
+        Me.dgvOpen_UInit.Width = 51
         '
         'dgvOpen_DatePrinted
         '
@@ -1848,7 +1848,7 @@ Partial Class frmOrder
     Friend WithEvents txtSerialBWPFX As TextBox
     Friend WithEvents txtQty As TextBox
     Friend WithEvents txtPrinter As TextBox
-    Friend WithEvents txtESeriaBW As TextBox
+    Friend WithEvents txtESerialBW As TextBox
     Friend WithEvents tlpOrders As TableLayoutPanel
     Friend WithEvents grpOrders As GroupBox
     Friend WithEvents txtNotes As TextBox
@@ -1860,7 +1860,7 @@ Partial Class frmOrder
     Friend WithEvents dgvOpen_Order As DataGridViewTextBoxColumn
     Friend WithEvents dgvOpen_DueDate As DataGridViewTextBoxColumn
     Friend WithEvents dgvOpen_Dept As DataGridViewTextBoxColumn
-    Friend WithEvents dgvOpen_Models As DataGridViewTextBoxColumn
+    Friend WithEvents dgvOpen_Model As DataGridViewTextBoxColumn
     Friend WithEvents dgvOpen_Line1 As DataGridViewTextBoxColumn
     Friend WithEvents dgvOpen_Line2 As DataGridViewTextBoxColumn
     Friend WithEvents dgvOpen_Line3 As DataGridViewTextBoxColumn
@@ -1873,7 +1873,7 @@ Partial Class frmOrder
     Friend WithEvents dgvOpen_Serial As DataGridViewTextBoxColumn
     Friend WithEvents dgvOpen_SerialSFX As DataGridViewTextBoxColumn
     Friend WithEvents dgvOpen_Qty As DataGridViewTextBoxColumn
-    Friend WithEvents dgvOpen_Unit As DataGridViewTextBoxColumn
+    Friend WithEvents dgvOpen_UInit As DataGridViewTextBoxColumn
     Friend WithEvents dgvOpen_DatePrinted As DataGridViewTextBoxColumn
     Friend WithEvents dgvOpen_Notes As DataGridViewTextBoxColumn
     Friend WithEvents dgvOpen_LPInit As DataGridViewTextBoxColumn

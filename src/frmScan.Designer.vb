@@ -36,7 +36,7 @@ Partial Class frmScan
         Me.lblBSSerial = New System.Windows.Forms.Label()
         Me.txtBSSerial = New System.Windows.Forms.TextBox()
         Me.lblESSerial = New System.Windows.Forms.Label()
-        Me.txtESSSerial = New System.Windows.Forms.TextBox()
+        Me.txtESSerial = New System.Windows.Forms.TextBox()
         Me.lblSQty = New System.Windows.Forms.Label()
         Me.txtSQty = New System.Windows.Forms.TextBox()
         Me.grpScan = New System.Windows.Forms.GroupBox()
@@ -106,7 +106,7 @@ Partial Class frmScan
         Me.tlpShip.Controls.Add(Me.lblBSSerial, 0, 4)
         Me.tlpShip.Controls.Add(Me.txtBSSerial, 1, 4)
         Me.tlpShip.Controls.Add(Me.lblESSerial, 0, 5)
-        Me.tlpShip.Controls.Add(Me.txtESSSerial, 1, 5)
+        Me.tlpShip.Controls.Add(Me.txtESSerial, 1, 5)
         Me.tlpShip.Controls.Add(Me.lblSQty, 0, 6)
         Me.tlpShip.Controls.Add(Me.txtSQty, 1, 6)
         Me.tlpShip.Dock = System.Windows.Forms.DockStyle.Fill
@@ -283,20 +283,20 @@ Partial Class frmScan
         Me.lblESSerial.Text = "End Serial:"
         Me.lblESSerial.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'txtESSSerial
+        'txtESSerial
         '
-        Me.txtESSSerial.Anchor = System.Windows.Forms.AnchorStyles.Left
-        Me.txtESSSerial.BackColor = System.Drawing.Color.DarkGray
-        Me.txtESSSerial.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtESSSerial.Font = New System.Drawing.Font("Consolas", 16.0!)
-        Me.txtESSSerial.ForeColor = System.Drawing.Color.Black
-        Me.txtESSSerial.Location = New System.Drawing.Point(153, 193)
-        Me.txtESSSerial.MaxLength = 12
-        Me.txtESSSerial.Name = "txtESSSerial"
-        Me.txtESSSerial.ReadOnly = True
-        Me.txtESSSerial.Size = New System.Drawing.Size(160, 32)
-        Me.txtESSSerial.TabIndex = 13
-        Me.txtESSSerial.TabStop = False
+        Me.txtESSerial.Anchor = System.Windows.Forms.AnchorStyles.Left
+        Me.txtESSerial.BackColor = System.Drawing.Color.DarkGray
+        Me.txtESSerial.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtESSerial.Font = New System.Drawing.Font("Consolas", 16.0!)
+        Me.txtESSerial.ForeColor = System.Drawing.Color.Black
+        Me.txtESSerial.Location = New System.Drawing.Point(153, 193)
+        Me.txtESSerial.MaxLength = 12
+        Me.txtESSerial.Name = "txtESSerial"
+        Me.txtESSerial.ReadOnly = True
+        Me.txtESSerial.Size = New System.Drawing.Size(160, 32)
+        Me.txtESSerial.TabIndex = 13
+        Me.txtESSerial.TabStop = False
         '
         'lblSQty
         '
@@ -732,7 +732,7 @@ Partial Class frmScan
 
     Friend WithEvents grpShip As GroupBox
     Friend WithEvents tlpShip As TableLayoutPanel
-    Friend WithEvents txtESSSerial As TextBox
+    Friend WithEvents txtESSerial As TextBox
     Friend WithEvents txtBSSerial As TextBox
     Friend WithEvents txtSQty As TextBox
     Friend WithEvents txtModel As TextBox

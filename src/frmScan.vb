@@ -38,7 +38,7 @@ Public Class frmScan
     ' Integer to control where in the scanning process we are
     Private m_intStep As Integer
 
-    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmScan_Load(sender As Object, e As EventArgs) Handles Me.Load
         If Not staMain.SizingGrip Then
             staMain.Padding = New Padding(0)
         End If
@@ -66,7 +66,7 @@ Public Class frmScan
 
     End Sub
 
-    Private Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmScan_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         staMain.Dispose()
         MyBase.Dispose()
     End Sub
@@ -118,7 +118,7 @@ Public Class frmScan
             txtBox.Text = L(1)
             txtModel.Text = L(3)
             txtBSSerial.Text = L(5)
-            txtESSSerial.Text = CalcSerial(L(5), L(4))
+            txtESSerial.Text = CalcSerial(L(5), L(4))
             txtSQty.Text = L(4)
 
         Catch
@@ -156,7 +156,7 @@ Public Class frmScan
                 txtEPSerial.Text = GetSerial(txtScan.Text)
                 txtPQty.Text = CalcQty(txtBPSerial.Text, txtEPSerial.Text)
                 lblMessage.Text = String.Empty
-                Call Passed(VerifyPrint(txtBSSerial.Text, txtESSSerial.Text, txtBPSerial.Text, txtEPSerial.Text))
+                Call Passed(VerifyPrint(txtBSSerial.Text, txtESSerial.Text, txtBPSerial.Text, txtEPSerial.Text))
         End Select
     End Sub
     Private Sub ScanReprint(ScanStep As Integer)
@@ -191,7 +191,7 @@ Public Class frmScan
                 txtEPSerial.Text = GetSerial(txtScan.Text)
                 txtPQty.Text = CalcQty(txtBPSerial.Text, txtEPSerial.Text)
                 txtRQty.Text = CalcQty(txtBRSerial.Text, txtERSerial.Text)
-                Call Passed(VerifyReprint(txtBSSerial.Text, txtESSSerial.Text, txtBPSerial.Text, txtEPSerial.Text, txtBRSerial.Text, txtERSerial.Text))
+                Call Passed(VerifyReprint(txtBSSerial.Text, txtESSerial.Text, txtBPSerial.Text, txtEPSerial.Text, txtBRSerial.Text, txtERSerial.Text))
         End Select
     End Sub
 
@@ -292,7 +292,7 @@ Public Class frmScan
             ' as a box above 255; such a run is not saved and fails, as an *ERROR* does. An empty
             ' reprint quantity, as in print mode, is stored as 0.
             Try
-                da.Insert(txtSite.Text, CInt(txtOrder.Text), CByte(txtBox.Text), txtModel.Text, txtBSSerial.Text, txtESSSerial.Text, CShort(txtSQty.Text), Date.Now, staMain_User.Text,
+                da.Insert(txtSite.Text, CInt(txtOrder.Text), CByte(txtBox.Text), txtModel.Text, txtBSSerial.Text, txtESSerial.Text, CShort(txtSQty.Text), Date.Now, staMain_User.Text,
                           txtBPSerial.Text, txtEPSerial.Text, CShort(txtPQty.Text), txtBRSerial.Text, txtERSerial.Text, If(String.IsNullOrEmpty(txtRQty.Text.Trim) = True, 0, CShort(txtRQty.Text)))
             Catch
                 Call Passed(False)

@@ -28,7 +28,7 @@ Partial Class frmShipLabel
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmShipLabel))
         Me.bndShipLabel = New System.Windows.Forms.BindingSource(Me.components)
         Me.rstApp = New WelraLio.App()
-        Me.tblShipLabels = New WelraLio.AppTableAdapters.qryLabelsTableAdapter()
+        Me.qryLabels = New WelraLio.AppTableAdapters.qryLabelsTableAdapter()
         Me.lblOrder = New System.Windows.Forms.Label()
         Me.txtOrder = New System.Windows.Forms.TextBox()
         Me.dgvShip = New System.Windows.Forms.DataGridView()
@@ -73,9 +73,9 @@ Partial Class frmShipLabel
         Me.rstApp.DataSetName = "App"
         Me.rstApp.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
-        'tblShipLabels
+        'qryLabels
         '
-        Me.tblShipLabels.ClearBeforeFill = True
+        Me.qryLabels.ClearBeforeFill = True
         '
         'lblOrder
         '
@@ -445,7 +445,7 @@ Partial Class frmShipLabel
 
     Friend WithEvents rstApp As WelraLio.App
     Friend WithEvents bndShipLabel As System.Windows.Forms.BindingSource
-    Friend WithEvents tblShipLabels As WelraLio.AppTableAdapters.qryLabelsTableAdapter
+    Friend WithEvents qryLabels As WelraLio.AppTableAdapters.qryLabelsTableAdapter
     Friend WithEvents lblOrder As System.Windows.Forms.Label
     Friend WithEvents txtOrder As System.Windows.Forms.TextBox
     Friend WithEvents dgvShip As System.Windows.Forms.DataGridView

@@ -15,7 +15,7 @@ Public Class frmShipLabel
     ''' Closes the form and removes any references
     ''' </summary>
     Private Sub frmShipLabel_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        tblShipLabels.Dispose()
+        qryLabels.Dispose()
         bndShipLabel.Dispose()
         With rstApp
             .Clear()
@@ -25,7 +25,7 @@ Public Class frmShipLabel
     End Sub
     ''' <summary>
     ''' Processes the Order entered.  It will query for every sub assy entry
-    ''' in the tblShipLabels table for the given Order then empty the entries for the order
+    ''' in the qryLabels query for the given Order then empty the entries for the order
     ''' from the tblShipLabel table.
     ''' </summary>
     Private Sub txtOrder_KeyDown(sender As Object, e As KeyEventArgs) Handles txtOrder.KeyDown
@@ -35,7 +35,7 @@ Public Class frmShipLabel
         Dim lngResult As Integer = 0
         ' Text that is not a whole number leaves the previous rows bound. The copy keeps the
         ' grid's rows apart from the adapter's table.
-        If Integer.TryParse(strOrder, lngResult) Then bndShipLabel.DataSource = tblShipLabels.GetOrders(CInt(txtOrder.Text.Trim())).Copy() ' It was able to parse so assume it is the order
+        If Integer.TryParse(strOrder, lngResult) Then bndShipLabel.DataSource = qryLabels.GetOrders(CInt(txtOrder.Text.Trim())).Copy() ' It was able to parse so assume it is the order
         btnCreate.Visible = bndShipLabel.Count <> 0 ' Makes the create button visible only if there are records in the list
         If Integer.TryParse(strOrder, lngResult) Then ' Only a valid order number can be removed
             Using tblShipLabel As New AppTableAdapters.tblShipLabelTableAdapter
