@@ -85,12 +85,12 @@ Public Class frmScan
         Next
 
         With lblResult
-            .BackColor = Color.FromName("DarkGray")
+            .BackColor = Color.DarkGray
             .Text = String.Empty
         End With
 
         With staMain_Info
-            .BackColor = Color.FromName("DarkGray")
+            .BackColor = Color.DarkGray
             .Text = String.Empty
         End With
 
@@ -111,15 +111,15 @@ Public Class frmScan
             ' Fields are site, box, order, model, quantity and beginning serial, as in enuLabel.
             ' Too few fields, or a quantity that is not a number, lands in the Catch and sets
             ' *ERROR*, which fails the run.
-            Dim L() As String = txtScan.Text.Split("*")
+            Dim strLabel() As String = txtScan.Text.Split("*")
 
-            txtSite.Text = L(0)
-            txtOrder.Text = L(2)
-            txtBox.Text = L(1)
-            txtModel.Text = L(3)
-            txtBSSerial.Text = L(5)
-            txtESSerial.Text = CalcSerial(L(5), L(4))
-            txtSQty.Text = L(4)
+            txtSite.Text = strLabel(enuLabel.Site)
+            txtOrder.Text = strLabel(enuLabel.Order)
+            txtBox.Text = strLabel(enuLabel.Box)
+            txtModel.Text = strLabel(enuLabel.Model)
+            txtBSSerial.Text = strLabel(enuLabel.BSerial)
+            txtESSerial.Text = CalcSerial(strLabel(enuLabel.BSerial), strLabel(enuLabel.Qty))
+            txtSQty.Text = strLabel(enuLabel.Qty)
 
         Catch
             txtSite.Text = "*ERROR*"
@@ -161,17 +161,15 @@ Public Class frmScan
     End Sub
     Private Sub ScanReprint(ScanStep As Integer)
         Select Case ScanStep
-            ' enuPrint values 0 to 2 equal those of enuReprint, so these cases line up with the
-            ' reprint steps.
-            Case enuPrint.Username
+            Case enuReprint.Username
                 If m_intMode = -1 Then Exit Sub
                 lblMessage.Text = "SCAN USERNAME"
-            Case enuPrint.Shipping
+            Case enuReprint.Shipping
                 If txtScan.TextLength > 15 Then Passed(False)
                 staMain_User.Text = txtScan.Text
                 If m_intMode = -1 Then Exit Sub
                 lblMessage.Text = "SCAN SHIPPING LABEL"
-            Case enuPrint.BPSerial
+            Case enuReprint.BPSerial
                 Call ShippingLabel()
                 If m_intMode = -1 Then Exit Sub
                 lblMessage.Text = "SCAN BEGINNING FORM SERIAL"
@@ -213,7 +211,7 @@ Public Class frmScan
         End Select
 
         With staMain_Info
-            .BackColor = Color.FromName("DarkGray")
+            .BackColor = Color.DarkGray
             .Text = String.Empty
         End With
 
@@ -239,9 +237,7 @@ Public Class frmScan
 
 
     Private Sub txtScan_KeyDown(sender As Object, e As KeyEventArgs) Handles txtScan.KeyDown
-        Dim KE As KeyEventArgs = CType(e, KeyEventArgs)
-        If Not KE.KeyCode = Keys.Return Then Exit Sub
-        If Not KE.KeyCode = Keys.Return Then Exit Sub
+        If Not e.KeyCode = Keys.Return Then Exit Sub
 
         ' A mode scan runs ClearForm, which sets the step to -1, then adds one, so the step 0
         ' prompt shows at once and the step is 1 by the next Enter. txtScan upper-cases typed
@@ -317,9 +313,9 @@ Public Class frmScan
     Private Function CalcQty(BSerial As String, ESerial As String) As String
         Try
             Dim intBegSerial As Integer = clsUtility.ExtractNumerics(BSerial)
-            Dim intSEndSerial As Integer = clsUtility.ExtractNumerics(ESerial)
+            Dim intEndSerial As Integer = clsUtility.ExtractNumerics(ESerial)
             ' Inclusive count: serials 1000 and 1049 give 50.
-            CalcQty = CType(intSEndSerial - intBegSerial + 1, String)
+            CalcQty = CType(intEndSerial - intBegSerial + 1, String)
         Catch ex As Exception
             CalcQty = "*ERROR*"
         End Try
