@@ -30,17 +30,17 @@ Public Class frmShipLabel
     ''' </summary>
     Private Sub txtOrder_KeyDown(sender As Object, e As KeyEventArgs) Handles txtOrder.KeyDown
         ' Every key except Enter returns here.
-        If Not e.KeyCode = Keys.Enter Or Not e.KeyCode = Keys.Enter Then Return ' If the enter key is pressed then
+        If Not e.KeyCode = Keys.Enter Then Return ' If the enter key is pressed then
         Dim strOrder As String = txtOrder.Text.Trim() ' Gets the order number
-        Dim lngResult As Integer = 0
+        Dim intOrder As Integer = 0
         ' Text that is not a whole number leaves the previous rows bound. The copy keeps the
         ' grid's rows apart from the adapter's table.
-        If Integer.TryParse(strOrder, lngResult) Then bndShipLabel.DataSource = qryLabels.GetOrders(CInt(txtOrder.Text.Trim())).Copy() ' It was able to parse so assume it is the order
+        If Integer.TryParse(strOrder, intOrder) Then bndShipLabel.DataSource = qryLabels.GetOrders(intOrder).Copy() ' It was able to parse so assume it is the order
         btnCreate.Visible = bndShipLabel.Count <> 0 ' Makes the create button visible only if there are records in the list
-        If Integer.TryParse(strOrder, lngResult) Then ' Only a valid order number can be removed
+        If Integer.TryParse(strOrder, intOrder) Then ' Only a valid order number can be removed
             Using tblShipLabel As New AppTableAdapters.tblShipLabelTableAdapter
                 ' The grid is filled before this delete runs.
-                tblShipLabel.delOrders(CInt(txtOrder.Text.Trim())) ' Removes the order just printed
+                tblShipLabel.delOrders(intOrder) ' Removes the order just printed
             End Using
         End If
         txtOrder.Clear()
@@ -55,25 +55,25 @@ Public Class frmShipLabel
     ''' <param name="Box">Box number being processed</param>
     ''' <param name="BoxQty">The BXQty for the box being processed</param>
     ''' <param name="Boxes">The total number of boxes from Qty in the current row being processed</param>
-    ''' <param name="dgvShip">The DataGridViewRow containing the data</param>
-    Private Sub CalcReport(BegSerial As Long, EndSerial As Long, Box As Integer, BoxQty As Integer, Boxes As Integer, dgvShip As DataGridViewRow)
+    ''' <param name="gvrRow">The DataGridViewRow containing the data</param>
+    Private Sub CalcReport(BegSerial As Long, EndSerial As Long, Box As Integer, BoxQty As Integer, Boxes As Integer, gvrRow As DataGridViewRow)
         Dim ShipLabel As New dbShipLabel
         With ShipLabel
             ' Cells are read by column index, so hidden columns such as Dept, Bldg and FormName
             ' still supply their values.
-            .shp_Order = CInt(dgvShip.DataGridView(dgvShip_Order.Index, dgvShip.Index).Value)
-            .shp_Site = CStr(dgvShip.DataGridView(dgvShip_Site.Index, dgvShip.Index).Value)
-            .shp_Date = CDate(dgvShip.DataGridView(dgvShip_DueDate.Index, dgvShip.Index).Value)
-            .shp_Dept = CStr(dgvShip.DataGridView(dgvShip_Dept.Index, dgvShip.Index).Value)
-            .shp_Bldg = CStr(dgvShip.DataGridView(dgvShip_Bldg.Index, dgvShip.Index).Value)
-            .shp_Model = CStr(dgvShip.DataGridView(dgvShip_Model.Index, dgvShip.Index).Value)
-            .shp_SerialPFX = CStr(dgvShip.DataGridView(dgvShip_SerialPFX.Index, dgvShip.Index).Value)
-            .shp_SerialSFX = CStr(dgvShip.DataGridView(dgvShip_SerialSFX.Index, dgvShip.Index).Value)
-            .shp_IDGroup = CStr(dgvShip.DataGridView(dgvShip_IDGroup.Index, dgvShip.Index).Value)
-            .shp_Form = CStr(dgvShip.DataGridView(dgvShip_FormName.Index, dgvShip.Index).Value)
+            .shp_Order = CInt(gvrRow.DataGridView(dgvShip_Order.Index, gvrRow.Index).Value)
+            .shp_Site = CStr(gvrRow.DataGridView(dgvShip_Site.Index, gvrRow.Index).Value)
+            .shp_Date = CDate(gvrRow.DataGridView(dgvShip_DueDate.Index, gvrRow.Index).Value)
+            .shp_Dept = CStr(gvrRow.DataGridView(dgvShip_Dept.Index, gvrRow.Index).Value)
+            .shp_Bldg = CStr(gvrRow.DataGridView(dgvShip_Bldg.Index, gvrRow.Index).Value)
+            .shp_Model = CStr(gvrRow.DataGridView(dgvShip_Model.Index, gvrRow.Index).Value)
+            .shp_SerialPFX = CStr(gvrRow.DataGridView(dgvShip_SerialPFX.Index, gvrRow.Index).Value)
+            .shp_SerialSFX = CStr(gvrRow.DataGridView(dgvShip_SerialSFX.Index, gvrRow.Index).Value)
+            .shp_IDGroup = CStr(gvrRow.DataGridView(dgvShip_IDGroup.Index, gvrRow.Index).Value)
+            .shp_Form = CStr(gvrRow.DataGridView(dgvShip_FormName.Index, gvrRow.Index).Value)
             ' Only the first box type feeds the label, matching the BXQty1 that sizes the boxes.
-            .shp_BoxType = CStr(dgvShip.DataGridView(dgvShip_BXTyp1.Index, dgvShip.Index).Value)
-            .shp_Qty = CShort(dgvShip.DataGridView(dgvShip_Qty.Index, dgvShip.Index).Value)
+            .shp_BoxType = CStr(gvrRow.DataGridView(dgvShip_BXTyp1.Index, gvrRow.Index).Value)
+            .shp_Qty = CShort(gvrRow.DataGridView(dgvShip_Qty.Index, gvrRow.Index).Value)
         End With
         With ShipLabel
             ' Serials are zero-padded to at least six digits, so 1001 becomes "001001". Longer
@@ -95,9 +95,8 @@ Public Class frmShipLabel
     ''' nearly fill it.  This includes an overflow of an additional 1% of 
     ''' the box size for site 0Y and 5% for all other sites
     ''' </summary>
-    ''' <param name="DataGridRow">One row that has all the data in a single order</param>
-    Private Sub CalcBox(DataGridRow As DataGridViewRow)
-        Dim gvrRow As DataGridViewRow = DataGridRow
+    ''' <param name="gvrRow">One row that has all the data in a single order</param>
+    Private Sub CalcBox(gvrRow As DataGridViewRow)
         Dim lngEndSerial = CLng(gvrRow.DataGridView(dgvShip_Serial.Index, gvrRow.Index).Value)
         Dim lngQty = CLng(gvrRow.DataGridView(dgvShip_Qty.Index, gvrRow.Index).Value)
         ' The row's Serial is the last serial of the run. For example, Serial 1230 with Qty 230
@@ -145,29 +144,29 @@ Public Class frmShipLabel
         Next
     End Sub
     ''' <summary>
-    ''' Gets the next available serial number and inrements it
+    ''' Gets the next available serial number and increments it
     ''' </summary>
     ''' <returns>long: the next serial number</returns>
     Private Function GetNextSerial() As Long
         Dim intYear As Integer = Date.Now.Year
         Dim lngSerial As Long
-        Dim intYear2 As Integer
+        Dim intSerialYear As Integer
         Using tblShipSerial As New AppTableAdapters.tblShipSerialTableAdapter
             Using rstShipSerial As New App.tblShipSerialDataTable
                 tblShipSerial.Fill(rstShipSerial)
                 If rstShipSerial.Rows.Count > 0 Then
-                    lngSerial = CLng(rstShipSerial(0)(0)) ' Serial Number
-                    intYear2 = CInt(rstShipSerial(0)(1))  ' Year
-                    If intYear2 <> intYear Then
+                    lngSerial = CLng(rstShipSerial(0)(rstShipSerial.shp_LabelSerialColumn))
+                    intSerialYear = CInt(rstShipSerial(0)(rstShipSerial.shp_LabelYearColumn))
+                    If intSerialYear <> intYear Then
                         ' The first label of a new year gets 9000000 itself, not 9000001. If the
                         ' serial table has no row, 0 is returned and nothing is stored.
                         lngSerial = 9000000 ' The serial numbers roll over each year so set the starting serial number
-                        intYear2 = intYear
+                        intSerialYear = intYear
                     Else
                         lngSerial += 1 ' Increment the shipping serial number
                     End If
-                    rstShipSerial(0)(0) = lngSerial
-                    rstShipSerial(0)(1) = intYear2
+                    rstShipSerial(0)(rstShipSerial.shp_LabelSerialColumn) = lngSerial
+                    rstShipSerial(0)(rstShipSerial.shp_LabelYearColumn) = intSerialYear
                     tblShipSerial.Update(rstShipSerial)
                 End If
             End Using
@@ -194,7 +193,7 @@ Public Class frmShipLabel
                 CalcBox(DataGridRow) ' Calculates the serials and then the boxes needed
             Next
             Using tblShipLabel As New AppTableAdapters.tblShipLabelTableAdapter
-                For Each ShipLabel As dbShipLabel In m_lstShipLabel ' Loop through the list of lables
+                For Each ShipLabel As dbShipLabel In m_lstShipLabel ' Loop through the list of labels
                     With ShipLabel ' Add it to the database
                         tblShipLabel.Insert(.shp_Order, .shp_Site, .shp_Date, .shp_Dept, .shp_Bldg, .shp_Model, .shp_SerialPFX,
                             .shp_BegSerial, .shp_EndSerial, .shp_SerialSFX, .shp_IDGroup, .shp_Form, .shp_BoxType, .shp_Qty, .shp_Box, .shp_BoxQty, .shp_Boxes, .shp_LabelSerial)
