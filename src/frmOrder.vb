@@ -66,7 +66,6 @@ Public Class frmOrder
                 ' empty table, since CopyToDataTable throws on an empty list.
                 Dim varOpen = tblOrders.GetData().
                               Where(Function(varRec) varRec.IsDatePrintedNull()).
-                              Select(Function(varRec) varRec).
                               OrderBy(Function(varRec) CDate(varRec.DueDate))
                 .DataSource = If(varOpen.Any(), varOpen.CopyToDataTable(), New App.tblOrdersDataTable())
 
@@ -94,7 +93,7 @@ Public Class frmOrder
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
         ' Get the next OrderID.
-        Dim intOrder As New Integer?(tblOrders.GetOrderID().GetValueOrDefault(70000))
+        Dim intOrder As Integer = tblOrders.GetOrderID().GetValueOrDefault(70000)
 
         ' Mono leaves the position where it was, so the new row is made the current one here.
         bndOrders.Position = bndOrders.IndexOf(bndOrders.AddNew())
@@ -203,7 +202,7 @@ Public Class frmOrder
         ' Non-numeric input leaves the loaded group unchanged, but the box is still cleared.
         If Integer.TryParse(strOrder, intOrder) Then
             ' The order number is kept so a delete can reload the same group.
-            m_intOrder = CInt(txtSearch.Text.Trim())
+            m_intOrder = intOrder
 
             tblOrders.FillByOrder(rstApp.tblOrders, m_intOrder)
 
@@ -231,10 +230,9 @@ Public Class frmOrder
     End Sub
 
     Private Sub dgvOpen_CellContentDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvOpen.CellContentDoubleClick
-        ' Column index 2 is the Order column. Reordering the dgvOpen columns changes what gets
-        ' searched. A double-click on a column header (row -1) loads nothing.
+        ' A double-click on a column header (row -1) loads nothing.
         If e.RowIndex < 0 Then Return
-        txtSearch.Text = dgvOpen(2, e.RowIndex).Value.ToString()
+        txtSearch.Text = dgvOpen(dgvOpen_Order.Index, e.RowIndex).Value.ToString()
         txtSearch_KeyDown(Me, New KeyEventArgs(Keys.Enter))
     End Sub
 
