@@ -68,24 +68,24 @@ Public Class frmMain
         Me.Enabled = False
         Me.staMain_Info.Text = String.Empty
         Try
-            ' using QFile importer, using defaults table adapter, using table instance
+            ' using QFile importer, using orders table adapter, using table instance
             Using QFiles As New clsQFile(String.Format("{0}\QFiles\", Environment.CurrentDirectory))
-                Using daDefaults As New AppTableAdapters.tblOrdersTableAdapter()
-                    Using tblDefaults As New App.tblOrdersDataTable()
+                Using daOrders As New AppTableAdapters.tblOrdersTableAdapter()
+                    Using tblOrders As New App.tblOrdersDataTable()
                         ' load table
-                        daDefaults.Fill(tblDefaults)
+                        daOrders.Fill(tblOrders)
                         ' loop through parsed QFiles
                         For Each rQFile As clsQFile.Order In QFiles.GEOrder
-                            ' get default by OrderID (no duplicates)
-                            Dim rDefault As DataRow = tblDefaults.Select(String.Format("{0}={1}", tblDefaults.OrderColumn.ColumnName, rQFile.OrderID)).FirstOrDefault()
+                            ' get order by OrderID (no duplicates)
+                            Dim rOrder As DataRow = tblOrders.Select(String.Format("{0}={1}", tblOrders.OrderColumn.ColumnName, rQFile.OrderID)).FirstOrDefault()
                             ' if qfile order not in table
-                            If rDefault Is Nothing Then
+                            If rOrder Is Nothing Then
                                 ' update information
                                 Me.staMain_Info.Text = String.Format("Processing Order: {0}", rQFile.OrderID)
                                 Application.DoEvents()
                                 ' insert qfile record
                                 With rQFile
-                                    daDefaults.Insert(.Site, .OrderID, .DueDate.ToShortDateString, .Department, .Model,
+                                    daOrders.Insert(.Site, .OrderID, .DueDate.ToShortDateString, .Department, .Model,
                                                       .Line1, .Line2, .Line3, .Line4, .MKTCode, .UPCode, .SerialPFX, String.Empty,
                                                       String.Empty, .Serial, .SerialSFX, .Qty, String.Empty, Nothing, String.Empty,
                                                       String.Empty, String.Empty, String.Empty)
