@@ -105,7 +105,7 @@ Public Class clsQFile
                 Dim intOrderID As Integer = CInt(strQFileInfo.Substring(enuOrders.OrderID, 6).Trim)
                 ' The date must be eight characters in yy/MM/dd form; ParseExact throws on any
                 ' other layout.
-                Dim varDueDate As Date = CDate(DateTime.ParseExact(strQFileInfo.Substring(enuOrders.DueDate, 8), "yy/MM/dd", CultureInfo.InvariantCulture).ToShortDateString)
+                Dim varDueDate As Date = DateTime.ParseExact(strQFileInfo.Substring(enuOrders.DueDate, 8), "yy/MM/dd", CultureInfo.InvariantCulture)
 
                 strmReader.ReadLine() 'Garbage line 3
                 strmReader.ReadLine() 'Garbage line 4

@@ -106,7 +106,7 @@ Public Class clsUtility
     End Sub
 
     'Returns the supplied value with characters removed that would be
-    'inavlid using a string as part of a file or path name.
+    'invalid using a string as part of a file or path name.
     Public Shared Function RemoveInvalidCharacters(ByVal Value As String) As String
 
         Dim strInvalidChars As String = New String(Path.GetInvalidFileNameChars) & New String(Path.GetInvalidPathChars)

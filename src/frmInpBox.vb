@@ -53,7 +53,7 @@ Public Class frmInpBox
         ' Nothing because m_strInput starts as Nothing.
         Select Case e.KeyValue
             Case Keys.Return
-                m_strInput = (txtInput.Text.Trim)
+                m_strInput = txtInput.Text.Trim
                 Me.DialogResult = DialogResult.OK
             Case Keys.Escape
                 m_strInput = Nothing
