@@ -86,9 +86,9 @@ Public Class frmMain
                                 ' insert qfile record
                                 With rQFile
                                     daOrders.Insert(.Site, .OrderID, .DueDate.ToShortDateString, .Department, .Model,
-                                                      .Line1, .Line2, .Line3, .Line4, .MKTCode, .UPCode, .SerialPFX, String.Empty,
-                                                      String.Empty, .Serial, .SerialSFX, .Qty, String.Empty, Nothing, String.Empty,
-                                                      String.Empty, String.Empty, String.Empty)
+                                                    .Line1, .Line2, .Line3, .Line4, .MKTCode, .UPCode, .SerialPFX, String.Empty,
+                                                    String.Empty, .Serial, .SerialSFX, .Qty, String.Empty, Nothing, String.Empty,
+                                                    String.Empty, String.Empty, String.Empty)
                                 End With
                             End If
                         Next
